@@ -78,7 +78,7 @@ Partial Class ProgressForm
         Me.Name = Global.Resources.StringTable.GetText517()
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
         Me.Text = Global.Resources.StringTable.GetText518()
         Me.TopMost = True
         Me.panelprogress.ResumeLayout(False)
