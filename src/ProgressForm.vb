@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ProgressForm
 
-    Private Sub PopupProgress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ProgressForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
   
     End Sub
 
